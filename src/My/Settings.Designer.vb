@@ -13,16 +13,16 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Module SettingsHolder
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.DraveFen.My.MySettings
+            Get
+                Return Global.DraveFen.My.MySettings.Current
+            End Get
+        End Property
+    End Module
 End Namespace
-
-<Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
- Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-Friend Module SettingsHolder
-
-    <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
-    Friend ReadOnly Property AppSettings() As Global.DraveFen.My.MySettings
-        Get
-            Return Global.DraveFen.My.MySettings.Current
-        End Get
-    End Property
-End Module
